@@ -106,7 +106,7 @@ Public Class Ticket_de_Produccion
         AsignarControlActivo()
     End Sub
 
-    Private Sub MedDiam_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MedDiam.MouseEnter
+    Private Sub MedDiam_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MedDiam.Enter
         MedDiam.SelectAll()
         AsignarControlActivo()
     End Sub
@@ -236,7 +236,8 @@ Public Class Ticket_de_Produccion
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Me.BuscarCigarros.ShowDialog() = Windows.Forms.DialogResult.OK Then
-
+            CodMarc.Text = Cigarro1.codmarc
+            DesMarc.Text = Cigarro1.desmarc
         End If
     End Sub
 
