@@ -188,9 +188,12 @@ Namespace UI.Windows.Forms
         Public Property DisabledBackColor() As Color Implements IBusinessBindable.DisabledBackColor
         Public Property DisabledForeColor() As Color Implements IBusinessBindable.DisabledForeColor
 
+        ''' <summary>
+        ''' The text without prompt characters, which Mono still shows while TextChanged is raised.
+        ''' </summary>
         Private Property BoundValue() As Object Implements IBusinessBindable.BoundValue
             Get
-                Return Text
+                Return Text.Replace(PromptChar, "")
             End Get
             Set(ByVal value As Object)
                 Text = Convert.ToString(value, CultureInfo.CurrentCulture)
@@ -262,6 +265,19 @@ Namespace UI.Windows.Forms
         Private Sub SetReadOnly(ByVal locked As Boolean) Implements IBusinessBindable.SetReadOnly
             Enabled = Not locked
         End Sub
+
+        ''' <summary>
+        ''' Text takes a date in any form that the current culture parses, as in Windows Forms; Mono's
+        ''' own setter takes only the displayed format.
+        ''' </summary>
+        Public Overrides Property Text() As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                If String.IsNullOrEmpty(value) Then MyBase.Text = value Else Me.Value = Date.Parse(value, CultureInfo.CurrentCulture)
+            End Set
+        End Property
 
         Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
             MyBase.OnValueChanged(eventargs)
