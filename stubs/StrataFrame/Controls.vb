@@ -397,6 +397,17 @@ Namespace UI.Windows.Forms
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
+        ''' <summary>
+        ''' Stacks the children again in their order once all of them exist: Mono can leave a
+        ''' later child, such as the detail window behind the fields, drawn over earlier ones.
+        ''' </summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            For Each child As Control In Controls.Cast(Of Control)().Reverse().ToArray()
+                child.BringToFront()
+            Next
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
