@@ -124,7 +124,7 @@ Public Class PantallaTests
     End Sub
 
     <Fact>
-    Public Sub ElTecladoEscribeEnElUltimoCampoYCancelarCierra()
+    Public Sub ElTecladoEscribeEnElUltimoCampoYEscCierra()
         Pantalla.Pulsar(form, "Edit")
         form.MedDiam.Focus()
         form.Uno.PerformClick()
@@ -133,7 +133,8 @@ Public Class PantallaTests
         form.btnBack.PerformClick()
         Assert.Equal("61", form.MedDiam.Text)
         Assert.Equal(61D, form.TicketProduccion1.MEDDIAM)
-        form.btnCancelar.PerformClick()
+        ' Esc presses the form's CancelButton, btnCancelar.
+        GetType(Form).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Keys.Escape})
         Application.DoEvents()
         Assert.True(form.IsDisposed OrElse Not form.Visible)
     End Sub
