@@ -13,9 +13,13 @@ Friend Module Pantalla
 
     ''' <summary>
     ''' Clicks a toolbar button: New, Edit, Delete, Save, Undo, First, Previous, Next, Last or Browse.
+    ''' As a mouse click does, the toolbar's ItemClicked comes first, then the button's Click.
     ''' </summary>
     Public Sub Pulsar(ByVal form As Ticket_de_Produccion, ByVal button As String)
-        form.MaintenanceFormToolStrip1.Items(button).PerformClick()
+        Dim item As ToolStripItem = form.MaintenanceFormToolStrip1.Items(button)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(form.MaintenanceFormToolStrip1, {New ToolStripItemClickedEventArgs(item)})
+        item.PerformClick()
         Application.DoEvents()
     End Sub
 
