@@ -13,13 +13,16 @@ Friend Module Pantalla
 
     ''' <summary>
     ''' Clicks a toolbar button: New, Edit, Delete, Save, Undo, First, Previous, Next, Last or Browse.
-    ''' As a mouse click does, the toolbar's ItemClicked comes first, then the button's Click.
+    ''' The toolbar's own mouse handling takes it, as from a mouse moved onto the button, pressed
+    ''' and released there.
     ''' </summary>
     Public Sub Pulsar(ByVal form As Ticket_de_Produccion, ByVal button As String)
-        Dim item As ToolStripItem = form.MaintenanceFormToolStrip1.Items(button)
-        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(form.MaintenanceFormToolStrip1, {New ToolStripItemClickedEventArgs(item)})
-        item.PerformClick()
+        Dim toolbar As ToolStrip = form.MaintenanceFormToolStrip1
+        Dim bounds As Drawing.Rectangle = toolbar.Items(button).Bounds
+        Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, bounds.X + bounds.Width \ 2, bounds.Y + bounds.Height \ 2, 0)
+        For Each handler As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(toolbar, {mouse})
+        Next
         Application.DoEvents()
     End Sub
 

@@ -34,6 +34,29 @@ Public Class PantallaTests
     End Sub
 
     <Fact>
+    Public Sub UnClicEnLaBarraSueltaElBotonAntesDeActuar()
+        Dim pulsado As New List(Of Boolean)
+        Dim mensajes As New List(Of String)
+        AddHandler form.MaintenanceFormToolStrip1.ItemClicked, Sub() pulsado.Add(form.MaintenanceFormToolStrip1.Items(0).Pressed)
+        ' A message box that a click shows is noted and closed, so that the test goes on.
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each open As Form In Application.OpenForms.OfType(Of Form)().Where(Function(other) other IsNot form).ToArray()
+                                           mensajes.Add(open.Text)
+                                           open.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            Pantalla.Pulsar(form, "New")
+            Assert.Equal(MicroFour.StrataFrame.Business.BusinessEditingState.Adding, form.TicketProduccion1.EditingState)
+            Pantalla.Pulsar(form, "Undo")
+        End Using
+        Assert.Equal({False, False}, pulsado)
+        Assert.Empty(mensajes)
+        Assert.Equal(MicroFour.StrataFrame.Business.BusinessEditingState.Idle, form.TicketProduccion1.EditingState)
+    End Sub
+
+    <Fact>
     Public Sub BuscarMuestraElTicketDelNumero()
         form.NoTicket.Text = "102"
         form.BuscarTicket.PerformClick()

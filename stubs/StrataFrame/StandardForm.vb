@@ -95,7 +95,7 @@ Namespace UI.Windows.Forms
         End Property
 
         Private Sub AddButton(ByVal name As String, ByVal text As String, ByVal action As Action(Of StandardForm))
-            Dim button As New ToolStripButton(text) With {.Name = name}
+            Dim button As New MaintenanceButton With {.Text = text, .Name = name}
             AddHandler button.Click, Sub()
                                          Dim form As StandardForm = CType(ParentContainer, StandardForm)
                                          action(form)
@@ -104,11 +104,44 @@ Namespace UI.Windows.Forms
             Items.Add(button)
         End Sub
 
+        ''' <summary>
+        ''' Releases the buttons before the click is raised, as Windows Forms does: Mono raises
+        ''' ItemClicked and Click while the button is still pressed, and releases it afterwards
+        ''' only if it is still enabled.
+        ''' </summary>
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            For Each button As MaintenanceButton In Items.OfType(Of MaintenanceButton)()
+                button.Released = True
+            Next
+            MyBase.OnMouseUp(e)
+        End Sub
+
         Private Sub EnableButtons(ByVal state As BusinessEditingState)
             For Each item As ToolStripItem In Items
                 item.Enabled = (state = BusinessEditingState.Idle) <> (item.Name = "Save" OrElse item.Name = "Undo")
             Next
         End Sub
+
+        ''' <summary>
+        ''' A toolbar button that is no longer Pressed once the mouse button is released.
+        ''' </summary>
+        Private Class MaintenanceButton
+            Inherits ToolStripButton
+
+            Public Released As Boolean
+
+            Public Overrides ReadOnly Property Pressed() As Boolean
+                Get
+                    Return MyBase.Pressed AndAlso Not Released
+                End Get
+            End Property
+
+            Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+                Released = False
+                MyBase.OnMouseDown(e)
+            End Sub
+
+        End Class
 
     End Class
 
