@@ -259,7 +259,7 @@ Public Class Ticket_de_Produccion
     ''' The empuñero and pegador are found by table number (nummesa), while the supervisor is found
     ''' by employee code in BuscarNombreEmpleado.
     ''' </summary>
-    Private Sub BuscarNombreEmpuPega(ByVal nNumMesa As Integer, ByVal cEmpunerooPegador As String)
+    Private Sub BuscarNombreEmpuPega(ByVal nNumMesa As String, ByVal cEmpunerooPegador As String)
 
         If nNumMesa.ToString <> "" Then
 

@@ -105,6 +105,15 @@ Public Class PantallaTests
     End Sub
 
     <Fact>
+    Public Sub UnEmpuneroVaciadoNoCierraLaPantalla()
+        Pantalla.Pulsar(form, "New")
+        Pantalla.Escribir(form.nNumEmpu, "", form.nNumPega)
+        Assert.True(form.Visible)
+        Pantalla.Escribir(form.nNumEmpu, "5", form.nNumPega)
+        Assert.Equal("Luis Diaz", form.NombreEmpunero.Text)
+    End Sub
+
+    <Fact>
     Public Sub EditarGuardaODeshaceLosCambios()
         Pantalla.Pulsar(form, "Edit")
         Assert.Same(form.ProNeta, form.OwnerControl)
