@@ -403,6 +403,19 @@ Namespace UI.Windows.Forms
         ''' </summary>
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
+            Restack()
+        End Sub
+
+        ''' <summary>
+        ''' Stacks the children again when one of them is resized: Mono shows a child of no size,
+        ''' such as an empty label, only once it has one, and cannot restack it before.
+        ''' </summary>
+        Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            AddHandler e.Control.SizeChanged, Sub() If Created Then Restack()
+        End Sub
+
+        Private Sub Restack()
             For Each child As Control In Controls.Cast(Of Control)().Reverse().ToArray()
                 child.BringToFront()
             Next
