@@ -210,6 +210,18 @@ Namespace UI.Windows.Forms
         End Sub
 
         ''' <summary>
+        ''' A read-only box takes no typing, as in Windows Forms: Mono's masked text box edits its
+        ''' text on a key press or on Delete even when it is read-only.
+        ''' </summary>
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            If [ReadOnly] Then e.Handled = True Else MyBase.OnKeyPress(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            If [ReadOnly] AndAlso e.KeyCode = Keys.Delete Then e.Handled = True Else MyBase.OnKeyDown(e)
+        End Sub
+
+        ''' <summary>
         ''' Selecting the control again from its own Enter handler, as the form's handlers do, is a
         ''' no-op: Mono would otherwise raise Enter again, without end.
         ''' </summary>
