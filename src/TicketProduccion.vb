@@ -94,9 +94,8 @@ Partial Public Class TicketProduccion
     ''' This Fill routine retrieves the first 100 TicketProduccion records.
     ''' </summary>
     Public Sub FillTop100()
-        ' Without ORDER BY, which hundred rows come back is not defined. The table name has no
-        ' schema, so it resolves through the login's default schema.
-        FillDataTable("SELECT TOP 100 * FROM TABA_TICKETS_PRODUCCION")
+        ' Without ORDER BY, which hundred rows come back is not defined.
+        FillDataTable("SELECT TOP 100 * FROM RENTELIO.TABA_TICKETS_PRODUCCION")
     End Sub
 
     Public Overloads Sub FillByNoTicket(ByVal NoTicket As String)
