@@ -318,7 +318,7 @@ Public Class Ticket_de_Produccion
 
     ''' <summary>
     ''' Clears the lookup labels and then rebuilds them from the bound fields. This also repositions
-    ''' Cigarro1 on the ticket's brand, which BeforeSave relies on.
+    ''' Cigarro1 on the ticket's brand.
     ''' </summary>
     Private Sub ActualizarDatosDePantalla()
         LimpiarDatosPantalla()
@@ -335,24 +335,34 @@ Public Class Ticket_de_Produccion
     End Sub
     ''' <summary>
     ''' Stamps the machine name and save time on the ticket. It also turns the empuñero and pegador
-    ''' table numbers into employee codes by seeking Empleado1 on nummesa.
+    ''' table numbers into employee codes by seeking Empleado1 on nummesa; a table number that is
+    ''' empty, or that no employee has, gives an empty code.
     ''' </summary>
     Private Sub TicketProduccion1_BeforeSave(ByVal e As MicroFour.StrataFrame.Data.BeforeSaveUndoEventArgs) Handles TicketProduccion1.BeforeSave
 
         Me.TicketProduccion1.PCNAME = My.Computer.Name
 
-        Me.Empleado1.Seek("nummesa=" & nNumEmpu.Text.ToString)
-        Me.TicketProduccion1.CODEMPE = Me.Empleado1.cod_emp
-        Me.Empleado1.Seek("nummesa=" & nNumPega.Text.ToString)
-        Me.TicketProduccion1.CODEMPP = Me.Empleado1.cod_emp
+        If IsNumeric(nNumEmpu.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumEmpu.Text.ToString) = True Then
+            Me.TicketProduccion1.CODEMPE = Me.Empleado1.cod_emp
+        Else
+            Me.TicketProduccion1.CODEMPE = ""
+        End If
+        If IsNumeric(nNumPega.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumPega.Text.ToString) = True Then
+            Me.TicketProduccion1.CODEMPP = Me.Empleado1.cod_emp
+        Else
+            Me.TicketProduccion1.CODEMPP = ""
+        End If
         ' Pads the supervisor number to the same six digits used for the lookup, so "42" is stored
         ' as "000042".
         Me.TicketProduccion1.NUMSUPE = cNumSupe.Text.PadLeft(6, "0"c)
-        ' ARTICULO is built from Cigarro1's current row, so Cigarro1 must already be positioned on
-        ' this ticket's brand. BuscarDescripcionCigarro does that when CodMarc loses focus or the
-        ' record is shown.
-        Me.TicketProduccion1.ARTICULO = Me.Cigarro1.exa_01_02 & "-" & Me.Cigarro1.exa_03_04 & "-" _
-        & Me.Cigarro1.exa_05_06 & "-" & Me.Cigarro1.exa_07_11 & "-" & Me.Cigarro1.exa_12_13 & "-" & Me.Cigarro1.exa_14_15
+        ' ARTICULO is built from the row of this ticket's brand, which Cigarro1 is positioned on
+        ' here; a brand code that is not found gives an empty ARTICULO.
+        If CodMarc.Text.Length > 0 AndAlso Me.Cigarro1.Seek("codmarc=" & CodMarc.Text) = True Then
+            Me.TicketProduccion1.ARTICULO = Me.Cigarro1.exa_01_02 & "-" & Me.Cigarro1.exa_03_04 & "-" _
+            & Me.Cigarro1.exa_05_06 & "-" & Me.Cigarro1.exa_07_11 & "-" & Me.Cigarro1.exa_12_13 & "-" & Me.Cigarro1.exa_14_15
+        Else
+            Me.TicketProduccion1.ARTICULO = ""
+        End If
 
         Me.TicketProduccion1.FECHTRA = Now()
 

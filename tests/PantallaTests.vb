@@ -102,6 +102,18 @@ Public Class PantallaTests
         form.NoTicket.Text = "103"
         form.BuscarTicket.PerformClick()
         Assert.Equal("80", form.ProNeta.Text)
+
+        ' A brand and a pegador that are not found, and no empuñero, leave their codes empty.
+        Pantalla.Pulsar(form, "New")
+        form.NoTicket.Text = "104"
+        Pantalla.Escribir(form.CodMarc, "99999", form.ProNeta)
+        Pantalla.Escribir(form.nNumEmpu, "", form.nNumPega)
+        Pantalla.Escribir(form.nNumPega, "8", form.cNumSupe)
+        Pantalla.Pulsar(form, "Save")
+        guardado = Consultar("SELECT * FROM TABA_TICKETS_PRODUCCION WHERE NUMTICK = @p0", 104).Rows(0)
+        Assert.Equal("", guardado("CODEMPE"))
+        Assert.Equal("", guardado("CODEMPP"))
+        Assert.Equal("", guardado("ARTICULO"))
     End Sub
 
     <Fact>
