@@ -261,14 +261,21 @@ Public Class Ticket_de_Produccion
     ''' </summary>
     Private Sub BuscarNombreEmpuPega(ByVal nNumMesa As String, ByVal cEmpunerooPegador As String)
 
-        If nNumMesa.ToString <> "" Then
+        ' An empty table number, or one left with a gap in its mask ("1 5"), is not looked up.
+        If IsNumeric(nNumMesa) Then
 
             If cEmpunerooPegador = "E" Then
-                Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString)
-                Me.NombreEmpunero.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
+                If Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString) = True Then
+                    Me.NombreEmpunero.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
+                Else
+                    Me.NombreEmpunero.Text = ""
+                End If
             ElseIf cEmpunerooPegador = "P" Then
-                Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString)
-                Me.NombrePegador.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
+                If Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString) = True Then
+                    Me.NombrePegador.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
+                Else
+                    Me.NombrePegador.Text = ""
+                End If
             End If
 
         End If

@@ -121,6 +121,8 @@ Public Class PantallaTests
         Pantalla.Pulsar(form, "New")
         Pantalla.Escribir(form.nNumEmpu, "", form.nNumPega)
         Assert.True(form.Visible)
+        Pantalla.Escribir(form.nNumEmpu, "1 5", form.nNumPega)
+        Assert.True(form.Visible)
         Pantalla.Escribir(form.nNumEmpu, "5", form.nNumPega)
         Assert.Equal("Luis Diaz", form.NombreEmpunero.Text)
     End Sub
