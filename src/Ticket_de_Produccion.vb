@@ -83,7 +83,7 @@ Public Class Ticket_de_Produccion
         AsignarControlActivo()
     End Sub
 
-    Private Sub Marca_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProNeta.GotFocus
+    Private Sub Marca_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CodMarc.GotFocus
         CodMarc.SelectAll()
     End Sub
 
@@ -111,7 +111,7 @@ Public Class Ticket_de_Produccion
         AsignarControlActivo()
     End Sub
 
-    Private Sub MedDiam_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProNeta.GotFocus
+    Private Sub MedDiam_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MedDiam.GotFocus
         MedDiam.SelectAll()
     End Sub
 
