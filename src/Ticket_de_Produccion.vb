@@ -387,7 +387,7 @@ Public Class Ticket_de_Produccion
 
     Private Sub TicketProduccion1_EditingStateChanged(ByVal e As MicroFour.StrataFrame.Business.EditingStateChangedEventArgs) Handles TicketProduccion1.EditingStateChanged
         ' Besides navigation, this is the only other point where the lookup labels are rebuilt.
-        If e.EditingState = CType(1, BusinessEditingState) Then
+        If e.EditingState = BusinessEditingState.Editing Then
             ActualizarDatosDePantalla()
         End If
     End Sub
