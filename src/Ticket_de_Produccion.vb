@@ -265,13 +265,13 @@ Public Class Ticket_de_Produccion
         If IsNumeric(nNumMesa) Then
 
             If cEmpunerooPegador = "E" Then
-                If Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString) = True Then
+                If Me.Empleado1.Seek("nummesa=" & nNumMesa) = True Then
                     Me.NombreEmpunero.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
                 Else
                     Me.NombreEmpunero.Text = ""
                 End If
             ElseIf cEmpunerooPegador = "P" Then
-                If Me.Empleado1.Seek("nummesa=" & nNumMesa.ToString) = True Then
+                If Me.Empleado1.Seek("nummesa=" & nNumMesa) = True Then
                     Me.NombrePegador.Text = Me.Empleado1.nombre.Trim & " " & Me.Empleado1.apellido.Trim
                 Else
                     Me.NombrePegador.Text = ""
@@ -286,7 +286,7 @@ Public Class Ticket_de_Produccion
     ''' Pads the code to six digits and writes the padded value back into cNumSupe before the
     ''' lookup. It returns an empty string when the code is empty or no employee matches.
     ''' </summary>
-    Private Function BuscarNombreEmpleado(ByVal cCodigo As String) As Object
+    Private Function BuscarNombreEmpleado(ByVal cCodigo As String) As String
         Dim cPadLeft As String
         Dim cNombreCompleto As String = ""
 
@@ -349,12 +349,12 @@ Public Class Ticket_de_Produccion
 
         Me.TicketProduccion1.PCNAME = My.Computer.Name
 
-        If IsNumeric(nNumEmpu.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumEmpu.Text.ToString) = True Then
+        If IsNumeric(nNumEmpu.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumEmpu.Text) = True Then
             Me.TicketProduccion1.CODEMPE = Me.Empleado1.cod_emp
         Else
             Me.TicketProduccion1.CODEMPE = ""
         End If
-        If IsNumeric(nNumPega.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumPega.Text.ToString) = True Then
+        If IsNumeric(nNumPega.Text) AndAlso Me.Empleado1.Seek("nummesa=" & nNumPega.Text) = True Then
             Me.TicketProduccion1.CODEMPP = Me.Empleado1.cod_emp
         Else
             Me.TicketProduccion1.CODEMPP = ""
