@@ -218,24 +218,23 @@ Public Class Cigarro
 	End Function
 
 
-	Protected Sub AddBrokenRule(ByVal Field As CigarroFieldNames, ByVal ErrorMessage As String)
-		' Casts to System.Enum so a rule can name its field with a CigarroFieldNames member, which
-		' the compiler checks. The string overload below accepts any name, including one that is
-		' not a column.
-		MyBase.AddBrokenRule(CType(Field, System.Enum), ErrorMessage)
+	Protected Overloads Sub AddBrokenRule(ByVal Field As CigarroFieldNames, ByVal ErrorMessage As String)
+		' A rule can name its field with a CigarroFieldNames member, which the compiler checks. The
+		' string overload below accepts any name, including one that is not a column.
+		MyBase.AddBrokenRule(Field, ErrorMessage)
 	End Sub
 
-	Protected Sub AddBrokenRule(ByVal FieldName As String, ByVal ErrorMessage As String)
+	Protected Overloads Sub AddBrokenRule(ByVal FieldName As String, ByVal ErrorMessage As String)
 		MyBase.AddBrokenRule(FieldName, ErrorMessage)
 	End Sub
 
-	Protected Sub AddBrokenRuleByKey(ByVal Field As CigarroFieldNames, ByVal ErrorMessageKey As String)
+	Protected Overloads Sub AddBrokenRuleByKey(ByVal Field As CigarroFieldNames, ByVal ErrorMessageKey As String)
 		' Enum form of the key-based overload, with the same compile-time check on the field as
 		' AddBrokenRule above.
-		MyBase.AddBrokenRuleByKey(CType(Field, System.Enum), ErrorMessageKey)
+		MyBase.AddBrokenRuleByKey(Field, ErrorMessageKey)
 	End Sub
 
-	Protected Sub AddBrokenRuleByKey(ByVal FieldName As String, ByVal ErrorMessageKey As String)
+	Protected Overloads Sub AddBrokenRuleByKey(ByVal FieldName As String, ByVal ErrorMessageKey As String)
 		MyBase.AddBrokenRuleByKey(FieldName, ErrorMessageKey)
 	End Sub
 

@@ -130,7 +130,7 @@ Partial Public Class TicketProduccion
     End Sub
 
     Protected Overloads Sub AddBrokenRuleByKey(ByVal Field As TicketProduccionFieldNames, ByVal ErrorMessageKey As String)
-      MyBase.AddBrokenRuleByKey(DirectCast(Field, System.Enum), ErrorMessageKey)
+      MyBase.AddBrokenRuleByKey(Field, ErrorMessageKey)
     End Sub
 
     Protected Overloads Sub AddBrokenRuleByKey(ByVal FieldName As String, ByVal ErrorMessageKey As String)
