@@ -109,33 +109,33 @@ Public Class Empleado
 #Region "Table Schema"
 
     Protected Overrides Function CreateTableSchema() As System.Data.DataColumn()
-        ' Dim tmp(21) makes 22 slots, indexes 0 to 21, one per column. Adding a column means
+        ' Dim columns(21) makes 22 slots, indexes 0 to 21, one per column. Adding a column means
         ' raising this bound, because writing past it throws IndexOutOfRangeException. Keep the
         ' column order the same as in AllFieldNames and EmpleadoFieldNames.
-        Dim tmp(21) As System.Data.DataColumn
-        tmp(0) = New System.Data.DataColumn("cod_emp", GetType(System.String))
-        tmp(1) = New System.Data.DataColumn("apellido", GetType(System.String))
-        tmp(2) = New System.Data.DataColumn("nombre", GetType(System.String))
-        tmp(3) = New System.Data.DataColumn("fec_retiro", GetType(System.DateTime))
-        tmp(4) = New System.Data.DataColumn("nomespo", GetType(System.String))
-        tmp(5) = New System.Data.DataColumn("apeespo", GetType(System.String))
-        tmp(6) = New System.Data.DataColumn("traespo", GetType(System.String))
-        tmp(7) = New System.Data.DataColumn("trabuno", GetType(System.String))
-        tmp(8) = New System.Data.DataColumn("trabdos", GetType(System.String))
-        tmp(9) = New System.Data.DataColumn("trabtre", GetType(System.String))
-        tmp(10) = New System.Data.DataColumn("finiuno", GetType(System.DateTime))
-        tmp(11) = New System.Data.DataColumn("ffinuno", GetType(System.DateTime))
-        tmp(12) = New System.Data.DataColumn("finidos", GetType(System.DateTime))
-        tmp(13) = New System.Data.DataColumn("ffindos", GetType(System.DateTime))
-        tmp(14) = New System.Data.DataColumn("finitre", GetType(System.DateTime))
-        tmp(15) = New System.Data.DataColumn("ffintre", GetType(System.DateTime))
-        tmp(16) = New System.Data.DataColumn("puestra", GetType(System.Decimal))
-        tmp(17) = New System.Data.DataColumn("nummesa", GetType(System.Decimal))
-        tmp(18) = New System.Data.DataColumn("cod_aux", GetType(System.String))
-        tmp(19) = New System.Data.DataColumn("cod_comp", GetType(System.Decimal))
-        tmp(20) = New System.Data.DataColumn("tip_nom", GetType(System.Decimal))
-        tmp(21) = New System.Data.DataColumn("cod_sup", GetType(System.String))
-        Return tmp
+        Dim columns(21) As System.Data.DataColumn
+        columns(0) = New System.Data.DataColumn("cod_emp", GetType(System.String))
+        columns(1) = New System.Data.DataColumn("apellido", GetType(System.String))
+        columns(2) = New System.Data.DataColumn("nombre", GetType(System.String))
+        columns(3) = New System.Data.DataColumn("fec_retiro", GetType(System.DateTime))
+        columns(4) = New System.Data.DataColumn("nomespo", GetType(System.String))
+        columns(5) = New System.Data.DataColumn("apeespo", GetType(System.String))
+        columns(6) = New System.Data.DataColumn("traespo", GetType(System.String))
+        columns(7) = New System.Data.DataColumn("trabuno", GetType(System.String))
+        columns(8) = New System.Data.DataColumn("trabdos", GetType(System.String))
+        columns(9) = New System.Data.DataColumn("trabtre", GetType(System.String))
+        columns(10) = New System.Data.DataColumn("finiuno", GetType(System.DateTime))
+        columns(11) = New System.Data.DataColumn("ffinuno", GetType(System.DateTime))
+        columns(12) = New System.Data.DataColumn("finidos", GetType(System.DateTime))
+        columns(13) = New System.Data.DataColumn("ffindos", GetType(System.DateTime))
+        columns(14) = New System.Data.DataColumn("finitre", GetType(System.DateTime))
+        columns(15) = New System.Data.DataColumn("ffintre", GetType(System.DateTime))
+        columns(16) = New System.Data.DataColumn("puestra", GetType(System.Decimal))
+        columns(17) = New System.Data.DataColumn("nummesa", GetType(System.Decimal))
+        columns(18) = New System.Data.DataColumn("cod_aux", GetType(System.String))
+        columns(19) = New System.Data.DataColumn("cod_comp", GetType(System.Decimal))
+        columns(20) = New System.Data.DataColumn("tip_nom", GetType(System.Decimal))
+        columns(21) = New System.Data.DataColumn("cod_sup", GetType(System.String))
+        Return columns
     End Function
 
 #End Region
