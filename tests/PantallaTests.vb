@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs of the Ticket de Producción screen, each through the form as the program opens it.
+''' What the Ticket de Producción screen does, each tried through the form as the program opens it.
 ''' </summary>
 Public Class PantallaTests
     Implements IDisposable
